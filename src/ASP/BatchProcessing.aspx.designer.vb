@@ -11,6 +11,7 @@ Namespace ASP
     <System.Runtime.CompilerServices.CompilerGlobalScope()>
     Public Class insurance_batchprocessing_aspx
         Inherits Global.Insurance_SubmissionClaims
+        Implements System.Web.SessionState.IRequiresSessionState
 
         Private Shared __initialized As Boolean
         Private Shared __stringResource As Object
@@ -474,7 +475,9 @@ Namespace ASP
             Me.UpdatePanel1 = ctrl
             ctrl.ContentTemplate = New CompiledTemplateBuilder(New BuildTemplateMethod(AddressOf Me.__BuildControl__control2))
             ctrl.ID = "UpdatePanel1"
-            CType(ctrl, IAttributeAccessor).SetAttribute("style", "margin-top: 4px; width: 100%; height: 100%;")
+            If TypeOf CObj(ctrl) Is IAttributeAccessor Then
+                CType(ctrl, IAttributeAccessor).SetAttribute("style", "margin-top: 4px; width: 100%; height: 100%;")
+            End If
             Me.__BuildControl__control8(ctrl.Triggers)
             Return ctrl
         End Function
