@@ -47,6 +47,7 @@ http {
     server {
         listen 127.0.0.1:8080;
         root $root/src;
+        location ~ ^/(bin|obj|App_Data)/ { return 404; }
         location / {
             fastcgi_pass 127.0.0.1:9000;
             include /etc/nginx/fastcgi_params;
@@ -61,7 +62,8 @@ fi
 
 url=http://127.0.0.1:8080/Insurance/BatchProcessing.aspx
 for i in $(seq 120); do
-    [ "$(curl -s -o /dev/null -w '%{http_code}' "$url")" = 200 ] && break
+    [ "$(curl -s -o /dev/null -w '%{http_code}' "$url")" = 200 ] && echo "$url" && exit 0
     sleep 1
 done
-echo "$url"
+echo "The site does not answer at $url" >&2
+exit 1
