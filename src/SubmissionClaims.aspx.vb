@@ -37,7 +37,6 @@ Partial Class Insurance_SubmissionClaims
             Div_TPAName.Value = ""
             grdBatch.DataSource = Nothing
 
-            Dim opdate As Date
             Dim fsdate As New Date(Now.Year, Now.Month, 1)
 
             ' Adding one month to the 1st and then subtracting one day gives the month's last day,
@@ -71,14 +70,10 @@ Partial Class Insurance_SubmissionClaims
             Dim custname As String = ""
             Dim boolfromDate, boolToDate, flag As Boolean
             Dim effectiveFromDate, effectiveToDate As Date
-            Dim strInput As String
             boolfromDate = True
             boolToDate = True
             flag = True
             Dim dt As New DataTable
-            Dim dtInpatient As New DataTable
-            strInput = ""
-            Dim dtout As New DataTable
             TPAName = hidTPACode.Value
             InsName = hidInsCode.Value
             custname = hidcustCode.Value
