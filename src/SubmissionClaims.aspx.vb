@@ -65,19 +65,19 @@ Partial Class Insurance_SubmissionClaims
         Try
             Dim MyInsuranceBLL = New Cylaza.Mediware.CAS.Domain.InsuranceBLL()
             Dim objGen As New GenFunction
-            Dim TPAName As String = ""
-            Dim InsName As String = ""
-            Dim custname As String = ""
+            Dim TPACode As String = ""
+            Dim InsCode As String = ""
+            Dim custCode As String = ""
             Dim boolfromDate, boolToDate, flag As Boolean
             Dim effectiveFromDate, effectiveToDate As Date
             boolfromDate = True
             boolToDate = True
             flag = True
             Dim dt As New DataTable
-            TPAName = hidTPACode.Value
-            InsName = hidInsCode.Value
-            custname = hidcustCode.Value
-            hidcustomercode.Value = custname
+            TPACode = hidTPACode.Value
+            InsCode = hidInsCode.Value
+            custCode = hidcustCode.Value
+            hidcustomercode.Value = custCode
 
             If FDate.Value <> "" Then
                 boolfromDate = objGen.ConvertToDate(FDate.Value, effectiveFromDate, "dd/MM/yyyy")
@@ -124,13 +124,13 @@ Partial Class Insurance_SubmissionClaims
                 ' clause is added only when an item past index 0 is selected, with single quotes
                 ' doubled before concatenation.
                 If DropDownList1.SelectedIndex > 0 And TDate.Value <> "" And FDate.Value <> "" Then
-                    dt = MyInsuranceBLL.GetBatchDetails(effectiveFromDate, effectiveToDate, TPAName, InsName, txtBatchNo.Value, "filter", " AND INS_DESP_STATUS ='" & Replace(DropDownList1.SelectedItem.Value, "'", "''") & "'", custname)
+                    dt = MyInsuranceBLL.GetBatchDetails(effectiveFromDate, effectiveToDate, TPACode, InsCode, txtBatchNo.Value, "filter", " AND INS_DESP_STATUS ='" & Replace(DropDownList1.SelectedItem.Value, "'", "''") & "'", custCode)
                 ElseIf TDate.Value <> "" And FDate.Value <> "" Then
-                    dt = MyInsuranceBLL.GetBatchDetails(effectiveFromDate, effectiveToDate, TPAName, InsName, txtBatchNo.Value, "filter", "", custname)
+                    dt = MyInsuranceBLL.GetBatchDetails(effectiveFromDate, effectiveToDate, TPACode, InsCode, txtBatchNo.Value, "filter", "", custCode)
                 ElseIf DropDownList1.SelectedIndex > 0 Then
-                    dt = MyInsuranceBLL.GetBatchDetails(effectiveFromDate, effectiveToDate, TPAName, InsName, txtBatchNo.Value, "", " AND INS_DESP_STATUS ='" & Replace(DropDownList1.SelectedItem.Value, "'", "''") & "'", custname)
+                    dt = MyInsuranceBLL.GetBatchDetails(effectiveFromDate, effectiveToDate, TPACode, InsCode, txtBatchNo.Value, "", " AND INS_DESP_STATUS ='" & Replace(DropDownList1.SelectedItem.Value, "'", "''") & "'", custCode)
                 ElseIf DropDownList1.SelectedIndex = 0 Then
-                    dt = MyInsuranceBLL.GetBatchDetails(effectiveFromDate, effectiveToDate, TPAName, InsName, txtBatchNo.Value, "", "", custname)
+                    dt = MyInsuranceBLL.GetBatchDetails(effectiveFromDate, effectiveToDate, TPACode, InsCode, txtBatchNo.Value, "", "", custCode)
                 End If
             End If
             If dt.Rows.Count > 0 Then
