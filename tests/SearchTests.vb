@@ -94,6 +94,6 @@ Public Class SearchTests
         Assert.Contains("ShowError('Error','Failed to Load Batch Details');", html)
         Dim logged As String = File.ReadAllText(TestRows.LogFile).Substring(logBefore.Length)
         Assert.Contains("Method : btnSearch0_ServerClick , Exception: 42P01: relation ""ins_submission_bill"" does not exist", logged)
-        Assert.Equal(HttpStatusCode.NotFound, New HttpClient().GetAsync("http://127.0.0.1:8080/App_Data/ErrorLog.txt").Result.StatusCode)
+        Assert.Equal(HttpStatusCode.NotFound, New HttpClient().GetAsync(New Uri(New Uri(PageSession.PageUrl), TestRows.LogFile.Substring(TestRows.SiteRoot.Length))).Result.StatusCode)
     End Sub
 End Class
